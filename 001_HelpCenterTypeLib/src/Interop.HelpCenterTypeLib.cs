@@ -192,6 +192,10 @@ namespace HelpCenterTypeLib {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(135269457)]
         public virtual extern void Abort();
+        
+        public virtual extern event DPCHConnectionCheckEvents_onCheckDoneEventHandler onCheckDone;
+        
+        public virtual extern event DPCHConnectionCheckEvents_onStatusChangeEventHandler onStatusChange;
     }
 
     /// <summary>
@@ -205,6 +209,30 @@ namespace HelpCenterTypeLib {
     [ComSourceInterfaces("HelpCenterTypeLib.DPCHToolBarEvents\0\0")]
     public class PCHToolBarClass : IPCHToolBar, PCHToolBar, DPCHToolBarEvents_Event {
         
+        [DispId(135269120)]
+        public virtual extern string Definition {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(135269120)]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(135269120)]
+            [param: In()]
+            [param: MarshalAs(UnmanagedType.BStr)]
+            set;
+        }
+        
+        [DispId(135269121)]
+        public virtual extern tagTB_MODE Mode {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(135269121)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(135269121)]
+            [param: In()]
+            set;
+        }
+        
         /// <summary>
         /// bstrText selects the button; fEnabled is marshalled as a VARIANT_BOOL.
         /// </summary>
@@ -215,6 +243,8 @@ namespace HelpCenterTypeLib {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(135269129)]
         public virtual extern void SetVisibility([In] [MarshalAs(UnmanagedType.BStr)] string bstrText, [In] bool fVisible);
+        
+        public virtual extern event DPCHToolBarEvents_onCommandEventHandler onCommand;
     }
     
     [TypeLibType(TypeLibTypeFlags.FCanCreate)]
@@ -238,6 +268,14 @@ namespace HelpCenterTypeLib {
     [ClassInterface(ClassInterfaceType.None)]
     public class PCHHelpViewerWrapperClass : IPCHHelpViewerWrapper, PCHHelpViewerWrapper {
         
+        [DispId(135267328)]
+        public virtual extern object WebBrowser {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(135267328)]
+            [return: MarshalAs(UnmanagedType.IUnknown)]
+            get;
+        }
+        
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(135267344)]
         public virtual extern void Navigate([In] [MarshalAs(UnmanagedType.BStr)] string bstrURL);
@@ -245,6 +283,34 @@ namespace HelpCenterTypeLib {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(135267345)]
         public virtual extern void Print();
+    }
+    
+    /// <summary>
+    /// Coclass interfaces: each has the Guid of the default interface it extends and names the
+    /// class that implements it, with the events interface where that class has one.
+    /// </summary>
+    [ComImport()]
+    [Guid("FC7D9E71-3F9E-11D3-93C0-00C04F72DAF7")]
+    [CoClass(typeof(PCHConnectionCheckClass))]
+    public interface PCHConnectionCheck : IPCHConnectionCheck, DPCHConnectionCheckEvents_Event {
+    }
+    
+    [ComImport()]
+    [Guid("FC7D9E18-3F9E-11D3-93C0-00C04F72DAF7")]
+    [CoClass(typeof(PCHToolBarClass))]
+    public interface PCHToolBar : IPCHToolBar, DPCHToolBarEvents_Event {
+    }
+    
+    [ComImport()]
+    [Guid("BF72E210-FA10-4BB5-A348-269D7615A520")]
+    [CoClass(typeof(PCHHelpCenterClass))]
+    public interface PCHHelpCenter : IPCHHelpHost {
+    }
+    
+    [ComImport()]
+    [Guid("FC7D9E16-3F9E-11D3-93C0-00C04F72DAF7")]
+    [CoClass(typeof(PCHHelpViewerWrapperClass))]
+    public interface PCHHelpViewerWrapper : IPCHHelpViewerWrapper {
     }
     
     /// <summary>

@@ -202,19 +202,34 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
-
+        Button22.Visible = False
+        Button21.Visible = False
+        Button20.Visible = False
+        Button19.Visible = False
     End Sub
 
+    ''' <summary>
+    ''' Clipboard.SetText refuses an empty string, so an empty display copies nothing.
+    ''' </summary>
     Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem.Click
+        If TextBox1.Text <> "" Then
+            Clipboard.SetText(TextBox1.Text)
+        End If
+    End Sub
 
+    Private Sub PastToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PastToolStripMenuItem.Click
+        TextBox1.Text = Clipboard.GetText()
     End Sub
 
     Private Sub SciToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SciToolStripMenuItem.Click
-
+        Button22.Visible = True
+        Button21.Visible = True
+        Button20.Visible = True
+        Button19.Visible = True
     End Sub
 
     Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
-
+        TextBox1.Text = -Val(TextBox1.Text)
     End Sub
 
     Private Sub VToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VToolStripMenuItem.Click

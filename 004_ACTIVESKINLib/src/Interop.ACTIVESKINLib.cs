@@ -179,6 +179,72 @@ namespace ACTIVESKINLib
     [ComImport, Guid("0944D16C-D0F4-4389-982A-A085595A9EB3"), TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FLicensed), ComSourceInterfaces("ACTIVESKINLib._ISkinEvents\0\0"), ClassInterface(ClassInterfaceType.None)]
     public class SkinClass : ISkin, Skin, _ISkinEvents_Event
     {
+        [DispId(1)]
+        public virtual extern bool ApplyColors
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1)]
+            [param: In]
+            set;
+        }
+        [DispId(2)]
+        public virtual extern int WindowColor
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(2)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(2)]
+            [param: In]
+            set;
+        }
+        [DispId(3)]
+        public virtual extern int WindowTextColor
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(3)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(3)]
+            [param: In]
+            set;
+        }
+        [DispId(4)]
+        public virtual extern int PanelColor
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(4)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(4)]
+            [param: In]
+            set;
+        }
+        [DispId(5)]
+        public virtual extern int PanelTextColor
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(5)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(5)]
+            [param: In]
+            set;
+        }
+        [DispId(6)]
+        public virtual extern bool SkinClientArea
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(6)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(6)]
+            [param: In]
+            set;
+        }
         /// <summary>
         /// Each DispId has to match the engine's type library. Late-bound callers reach a member
         /// only by its id, so changing an id sends their call to a different method.
@@ -278,6 +344,18 @@ namespace ACTIVESKINLib
         public virtual extern void __getpaneltextcolor([MarshalAs(UnmanagedType.BStr)] string pVal);
         [TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall), DispId(0x6002001b)]
         public virtual extern void __setpaneltextcolor([MarshalAs(UnmanagedType.BStr)] string newVal);
+        public virtual extern event _ISkinEvents_SkinEventEventHandler SkinEvent;
+        public virtual extern event _ISkinEvents_RenderEventHandler Render;
+        public virtual extern event _ISkinEvents_SkinTimerEventHandler SkinTimer;
+        public virtual extern event _ISkinEvents_ClickEventHandler Click;
+        public virtual extern event _ISkinEvents_DblClickEventHandler DblClick;
+        public virtual extern event _ISkinEvents_MouseDownEventHandler MouseDown;
+        public virtual extern event _ISkinEvents_MouseUpEventHandler MouseUp;
+        public virtual extern event _ISkinEvents_MouseInEventHandler MouseIn;
+        public virtual extern event _ISkinEvents_MouseOutEventHandler MouseOut;
+        public virtual extern event _ISkinEvents_MouseMoveEventHandler MouseMove;
+        public virtual extern event _ISkinEvents_ScrollEventHandler Scroll;
+        public virtual extern event _ISkinEvents_ScrollTrackEventHandler ScrollTrack;
     }
 
     /// <summary>

@@ -1083,4 +1083,32 @@ namespace AxACTIVESKINLib
             parent.RaiseOnScrollTrack(parent, e);
         }
     }
+
+    /// <summary>
+    /// Handlers for AxSkin's events; sender is the AxSkin control, e carries the control's
+    /// arguments.
+    /// </summary>
+    public delegate void _ISkinEvents_SkinEventEventHandler(object sender, _ISkinEvents_SkinEventEvent e);
+
+    public delegate void _ISkinEvents_RenderEventHandler(object sender, _ISkinEvents_RenderEvent e);
+
+    public delegate void _ISkinEvents_SkinTimerEventHandler(object sender, _ISkinEvents_SkinTimerEvent e);
+
+    public delegate void _ISkinEvents_ClickEventHandler(object sender, _ISkinEvents_ClickEvent e);
+
+    public delegate void _ISkinEvents_DblClickEventHandler(object sender, _ISkinEvents_DblClickEvent e);
+
+    public delegate void _ISkinEvents_MouseDownEventHandler(object sender, _ISkinEvents_MouseDownEvent e);
+
+    public delegate void _ISkinEvents_MouseUpEventHandler(object sender, _ISkinEvents_MouseUpEvent e);
+
+    public delegate void _ISkinEvents_MouseInEventHandler(object sender, _ISkinEvents_MouseInEvent e);
+
+    public delegate void _ISkinEvents_MouseOutEventHandler(object sender, _ISkinEvents_MouseOutEvent e);
+
+    public delegate void _ISkinEvents_MouseMoveEventHandler(object sender, _ISkinEvents_MouseMoveEvent e);
+
+    public delegate void _ISkinEvents_ScrollEventHandler(object sender, _ISkinEvents_ScrollEvent e);
+
+    public delegate void _ISkinEvents_ScrollTrackEventHandler(object sender, _ISkinEvents_ScrollTrackEvent e);
 }

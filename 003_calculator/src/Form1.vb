@@ -1,6 +1,6 @@
 Public Class Form1
-    Dim s1 As Single
-    Dim s2 As Single
+    Dim s1 As Double
+    Dim s2 As Double
     ''' <summary>
     ''' Holds "+", "-", "*", "/", "l" or "s", and stays empty until an operator button is pressed.
     ''' </summary>
@@ -104,11 +104,12 @@ Public Class Form1
 
     ''' <summary>
     ''' Applies the pending op to s1 and the current entry. op is not reset afterwards, so pressing
-    ''' "=" again combines the same s1 with the result now shown. Single division by zero yields
-    ''' Infinity or NaN instead of throwing.
+    ''' "=" again combines the same s1 with the result now shown. Before any op, the entry stays.
+    ''' Double division by zero yields Infinity or NaN instead of throwing.
     ''' </summary>
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
         Beep()
+        If op = "" Then Exit Sub
         s2 = Val(TextBox1.Text)
         TextBox1.Clear()
         If op = "+" Then
@@ -135,13 +136,11 @@ Public Class Form1
     End Sub
 
     Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
-        Dim x As Int64
+        Dim x As Double
         x = 0
-        ' Both Text operands convert to Double under late binding, and the product is rounded into
-        ' an Int64. For example, "2.5" gives 6.25, stored as 6. Empty text throws
-        ' InvalidCastException rather than counting as 0.
-        x += TextBox1.Text * TextBox1.Text
-        ' Str puts a leading space before a non-negative number, so 6 shows as " 6". Val skips
+        ' Val reads the entry as the operator buttons do, so "2.5" gives 6.25 and empty text gives 0.
+        x += Val(TextBox1.Text) * Val(TextBox1.Text)
+        ' Str puts a leading space before a non-negative number, so 6.25 shows as " 6.25". Val skips
         ' that space when the value is read back.
         TextBox1.Text = Str(x)
     End Sub

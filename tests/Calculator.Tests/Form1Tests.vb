@@ -34,6 +34,7 @@ Public Class Form1Tests
         Assert.Equal("-1", Press(form.Button18, form.Button2, form.Button12, form.Button3, form.Button17))
         Assert.Equal("12", Press(form.Button18, form.Button4, form.Button13, form.Button3, form.Button17))
         Assert.Equal("4.5", Press(form.Button18, form.Button9, form.Button14, form.Button2, form.Button17))
+        Assert.Equal("123456790", Press(form.Button18, form.Button1, form.Button2, form.Button3, form.Button4, form.Button5, form.Button6, form.Button7, form.Button8, form.Button9, form.Button11, form.Button1, form.Button17))
     End Sub
 
     <Fact>
@@ -55,6 +56,7 @@ Public Class Form1Tests
     Public Sub PowerSquaresAndSqrtTakesTheRoot()
         Assert.Equal(" 81", Press(form.Button9, form.Button20))
         Assert.Equal("9", Press(form.Button19))
+        Assert.Equal(" 0", Press(form.Button18, form.Button20))
     End Sub
 
     <Fact>
@@ -67,7 +69,7 @@ Public Class Form1Tests
         Assert.Equal("Infinity", Press(form.Button1, form.Button14, form.Button10, form.Button17))
         Assert.Equal("2.2", Press(form.Button18, form.Button1, form.Button15, form.Button2, form.Button15, form.Button3, form.Button11, form.Button1, form.Button17))
         Assert.Equal("NaN", Press(form.Button18, form.Button12, form.Button4, form.Button17, form.Button19))
-        Assert.Equal(" 6", Press(form.Button18, form.Button2, form.Button15, form.Button5, form.Button20))
+        Assert.Equal(" 6.25", Press(form.Button18, form.Button2, form.Button15, form.Button5, form.Button20))
     End Sub
 
     <Fact>

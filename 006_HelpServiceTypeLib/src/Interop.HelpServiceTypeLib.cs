@@ -9,7 +9,7 @@ namespace HelpServiceTypeLib {
     /// </summary>
     [ComImport()]
     [Guid("833E4160-AFF7-4AC3-AAC2-9F24C1457BCE")]
-    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
+    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IPCHSEManager {
         
         /// <summary>
@@ -112,7 +112,7 @@ namespace HelpServiceTypeLib {
     /// </summary>
     [ComImport()]
     [Guid("833E4161-AFF7-4AC3-AAC2-9F24C1457BCE")]
-    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
+    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IPCHSEWrapperItem {
         
         /// <summary>
@@ -153,7 +153,7 @@ namespace HelpServiceTypeLib {
     
     [ComImport()]
     [Guid("833E4162-AFF7-4AC3-AAC2-9F24C1457BCE")]
-    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
+    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IPCHSEResultItem {
         
         /// <summary>
@@ -223,7 +223,7 @@ namespace HelpServiceTypeLib {
     /// </summary>
     [ComImport()]
     [Guid("833E4163-AFF7-4AC3-AAC2-9F24C1457BCE")]
-    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
+    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IPCHSEManagerInternal {
         
         /// <summary>
@@ -257,7 +257,7 @@ namespace HelpServiceTypeLib {
     /// </summary>
     [ComImport()]
     [Guid("833E4164-AFF7-4AC3-AAC2-9F24C1457BCE")]
-    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
+    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IPCHSEWrapperInternal {
         
         [DispId(0x8040500)]
@@ -315,7 +315,7 @@ namespace HelpServiceTypeLib {
     /// </summary>
     [ComImport()]
     [Guid("74932280-7AB6-4670-9704-128DEF4932EC")]
-    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
+    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IPCHSEParamItem {
         
         [ComAliasName("HelpServiceTypeLib.ParamTypeEnum")]
@@ -378,7 +378,7 @@ namespace HelpServiceTypeLib {
     /// </summary>
     [ComImport()]
     [Guid("833E4201-AFF7-4AC3-AAC2-9F24C1457BCE")]
-    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
+    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IPCHRemoteHelpContents {
         
         [DispId(0x8000100)]

@@ -8,11 +8,11 @@ namespace HelpCenterTypeLib
     
     
     /// <summary>
-    /// TypeLibType 4160 marks the interface dual and dispatchable, so late-bound script callers and
+    /// TypeLibType marks the interface dual and dispatchable, so late-bound script callers and
     /// this early-bound declaration share one vtable; member order here must match the type library
     /// exactly, because the runtime dispatches by slot and not by name.
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("FC7D9E31-3F9E-11D3-93C0-00C04F72DAF7")]
     [ComImport()]
     public interface IPCHFavorites : HelpServiceTypeLib.IPCHCollection
@@ -99,7 +99,7 @@ namespace HelpCenterTypeLib
     /// Scripting object exposed to pages hosted in the help center; every accessor is a COM call,
     /// so cache results instead of re-reading properties in loops.
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("FC7D9E11-3F9E-11D3-93C0-00C04F72DAF7")]
     [ComImport()]
     public interface IPCHHelpCenterExternal
@@ -461,7 +461,7 @@ namespace HelpCenterTypeLib
     /// Separate help host interface; its dispatch id is in the range assigned by default to the
     /// first vtable member, not to an explicitly numbered one.
     /// </summary>
-    [TypeLibType(((short)(4160)))]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual)]
     [Guid("BF72E210-FA10-4BB5-A348-269D7615A520")]
     [ComImport()]
     public interface IPCHHelpHost

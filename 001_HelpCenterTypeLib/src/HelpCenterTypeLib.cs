@@ -358,13 +358,13 @@ namespace HelpCenterTypeLib
 	}
 
 	/// <summary>
-	/// Flags 4160 mark a dual, dispatchable interface. ComImport with this GUID binds to the
+	/// The flags mark a dual, dispatchable interface. ComImport with this GUID binds to the
 	/// existing COM interface rather than defining a new one, so member order and dispatch IDs must
 	/// match the server's.
 	/// </summary>
 	[System.Runtime.InteropServices.ComImport()]
 	[System.Runtime.InteropServices.GuidAttribute("FC7D9E12-3F9E-11D3-93C0-00C04F72DAF7")]
-	[System.Runtime.InteropServices.TypeLibTypeAttribute((short)4160)]
+	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
 	public interface IPCHEvent
 	{
 		/// <summary>
@@ -460,7 +460,7 @@ namespace HelpCenterTypeLib
 
 	[System.Runtime.InteropServices.ComImport()]
 	[System.Runtime.InteropServices.GuidAttribute("FC7D9E71-3F9E-11D3-93C0-00C04F72DAF7")]
-	[System.Runtime.InteropServices.TypeLibTypeAttribute((short)4160)]
+	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
 	public interface IPCHConnectionCheck
 	{
 		[System.Runtime.InteropServices.DispIdAttribute(135269456)]
@@ -476,7 +476,7 @@ namespace HelpCenterTypeLib
 
 	[System.Runtime.InteropServices.ComImport()]
 	[System.Runtime.InteropServices.GuidAttribute("FC7D9E70-3F9E-11D3-93C0-00C04F72DAF7")]
-	[System.Runtime.InteropServices.TypeLibTypeAttribute((short)4160)]
+	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
 	public interface IPCHConnectivity
 	{
 		[System.Runtime.InteropServices.DispIdAttribute(135269376)]
@@ -557,7 +557,7 @@ namespace HelpCenterTypeLib
 
 	[System.Runtime.InteropServices.ComImport()]
 	[System.Runtime.InteropServices.GuidAttribute("FC7D9E40-3F9E-11D3-93C0-00C04F72DAF7")]
-	[System.Runtime.InteropServices.TypeLibTypeAttribute((short)4160)]
+	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
 	public interface IPCHContextMenu
 	{
 		[System.Runtime.InteropServices.DispIdAttribute(135268736)]
@@ -598,12 +598,12 @@ namespace HelpCenterTypeLib
 		obj, tagCN_STATUS lStatus);
 
 	/// <summary>
-	/// Dispatch-only source interface (4096 marks it dispatchable). The server raises events
-	/// through IDispatch with these dispatch IDs, so sinks implementing it must keep them.
+	/// Dispatch-only source interface. The server raises events through IDispatch with these
+	/// dispatch IDs, so sinks implementing it must keep them.
 	/// </summary>
 	[System.Runtime.InteropServices.ComImport()]
 	[System.Runtime.InteropServices.GuidAttribute("FC7D9E19-3F9E-11D3-93C0-00C04F72DAF7")]
-	[System.Runtime.InteropServices.TypeLibTypeAttribute((short)4096)]
+	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 	[System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 	public interface DPCHToolBarEvents
 	{
@@ -616,7 +616,7 @@ namespace HelpCenterTypeLib
 
 	[System.Runtime.InteropServices.ComImport()]
 	[System.Runtime.InteropServices.GuidAttribute("FC7D9E72-3F9E-11D3-93C0-00C04F72DAF7")]
-	[System.Runtime.InteropServices.TypeLibTypeAttribute((short)4096)]
+	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 	[System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 	public interface DPCHConnectionCheckEvents
 	{
@@ -640,7 +640,7 @@ namespace HelpCenterTypeLib
 
 	[System.Runtime.InteropServices.ComImport()]
 	[System.Runtime.InteropServices.GuidAttribute("FC7D9E61-3F9E-11D3-93C0-00C04F72DAF7")]
-	[System.Runtime.InteropServices.TypeLibTypeAttribute((short)4096)]
+	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 	[System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 	public interface DSAFIntercomClientEvents
 	{
@@ -662,7 +662,7 @@ namespace HelpCenterTypeLib
 
 	[System.Runtime.InteropServices.ComImport()]
 	[System.Runtime.InteropServices.GuidAttribute("FC7D9E63-3F9E-11D3-93C0-00C04F72DAF7")]
-	[System.Runtime.InteropServices.TypeLibTypeAttribute((short)4096)]
+	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 	[System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 	public interface DSAFIntercomServerEvents
 	{
@@ -684,7 +684,7 @@ namespace HelpCenterTypeLib
 
 	[System.Runtime.InteropServices.ComImport()]
 	[System.Runtime.InteropServices.GuidAttribute("FC7D9E51-3F9E-11D3-93C0-00C04F72DAF7")]
-	[System.Runtime.InteropServices.TypeLibTypeAttribute((short)4096)]
+	[System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 	[System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 	public interface DPCHPrintEngineEvents
 	{

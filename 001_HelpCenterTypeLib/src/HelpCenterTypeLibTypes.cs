@@ -11,7 +11,7 @@ namespace HelpCenterTypeLib {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("FC7D9E20-3F9E-11D3-93C0-00C04F72DAF7")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
     public interface IPCHHelpSession {
         
         /// <summary>
@@ -156,7 +156,7 @@ namespace HelpCenterTypeLib {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("FC7D9E21-3F9E-11D3-93C0-00C04F72DAF7")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
     public interface IPCHHelpSessionItem {
         
         /// <summary>
@@ -311,7 +311,7 @@ namespace HelpCenterTypeLib {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("FC7D9E16-3F9E-11D3-93C0-00C04F72DAF7")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
     public interface IPCHHelpViewerWrapper {
         
         [System.Runtime.InteropServices.DispIdAttribute(135267328)]
@@ -346,7 +346,7 @@ namespace HelpCenterTypeLib {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("FC7D9E32-3F9E-11D3-93C0-00C04F72DAF7")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
     public interface IPCHOptions {
         
         /// <summary>
@@ -444,7 +444,7 @@ namespace HelpCenterTypeLib {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("FC7D9E81-3F9E-11D3-93C0-00C04F72DAF7")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
     public interface IPCHParsedURL {
         
         /// <summary>
@@ -526,7 +526,7 @@ namespace HelpCenterTypeLib {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("FC7D9E50-3F9E-11D3-93C0-00C04F72DAF7")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
     public interface IPCHPrintEngine {
         
         /// <summary>
@@ -587,7 +587,7 @@ namespace HelpCenterTypeLib {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("FC7D9E13-3F9E-11D3-93C0-00C04F72DAF7")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
     public interface IPCHScriptableStream {
         
         /// <summary>
@@ -672,7 +672,7 @@ namespace HelpCenterTypeLib {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("FC7D9E80-3F9E-11D3-93C0-00C04F72DAF7")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
     public interface IPCHTextHelpers {
         
         /// <summary>
@@ -762,7 +762,7 @@ namespace HelpCenterTypeLib {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("FC7D9E18-3F9E-11D3-93C0-00C04F72DAF7")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
     public interface IPCHToolBar {
         
         [System.Runtime.InteropServices.DispIdAttribute(135269120)]
@@ -819,7 +819,7 @@ namespace HelpCenterTypeLib {
     /// The progress bar control's interface as AxPCHProgressBar uses it. No interface id is known
     /// here, so it is not bound to the COM interface.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FDual)]
     public interface IPCHProgressBar {
         
         [System.Runtime.InteropServices.DispIdAttribute(135269184)]

@@ -12,7 +12,7 @@ namespace HelpServiceTypeLib {
     ///</summary>
     [System.Runtime.InteropServices.GuidAttribute("833E4110-AFF7-4AC3-AAC2-9F24C1457BCE")]
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4160)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDual | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     public interface IPCHQueryResult {
 
         /// <summary>

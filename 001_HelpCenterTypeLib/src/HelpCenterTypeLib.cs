@@ -59,16 +59,16 @@ namespace HelpCenterTypeLib
 			// little-endian.
 			System.Guid guid = new System.Guid(
 				new byte [] { 
-                             (byte)(0x19), (byte)(0x9E), (byte)(0x7D), 
-			   (byte)(0xFC), (byte)(0x9E), (byte)(0x3F), (byte)(0xD3), (byte)(0x11), (byte)(0x93), 
-			   (byte)(0xC0), (byte)(0x00), (byte)(0xC0), (byte)(0x4F), (byte)(0x72), (byte)(0xDA), 
-			   (byte)(0xF7)});
+                             0x19, 0x9E, 0x7D, 
+			   0xFC, 0x9E, 0x3F, 0xD3, 0x11, 0x93, 
+			   0xC0, 0x00, 0xC0, 0x4F, 0x72, 0xDA, 
+			   0xF7});
 
 			// FindConnectionPoint throws if the container offers no such point. m_ConnectionPoint
 			// then stays null, so the next add tries Init again.
 			this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out pCP);
 
-			this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)pCP;
+			this.m_ConnectionPoint = pCP;
 
 			// The list is created only together with the connection point and nulled together with
 			// it, so the two are either both null or both set.
@@ -219,14 +219,14 @@ namespace HelpCenterTypeLib
 
 			System.Guid guid = new System.Guid(
 				new byte [] { 
-                             (byte)(0x72), (byte)(0x9E), (byte)(0x7D), 
-			   (byte)(0xFC), (byte)(0x9E), (byte)(0x3F), (byte)(0xD3), (byte)(0x11), (byte)(0x93), 
-			   (byte)(0xC0), (byte)(0x00), (byte)(0xC0), (byte)(0x4F), (byte)(0x72), (byte)(0xDA), 
-			   (byte)(0xF7)});
+                             0x72, 0x9E, 0x7D, 
+			   0xFC, 0x9E, 0x3F, 0xD3, 0x11, 0x93, 
+			   0xC0, 0x00, 0xC0, 0x4F, 0x72, 0xDA, 
+			   0xF7});
 
 			this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out pCP);
 
-			this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)pCP;
+			this.m_ConnectionPoint = pCP;
 
 			this.m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}

@@ -240,8 +240,7 @@ namespace AxACTIVESKINLib
             {
                 throw new AxHost.InvalidActiveXStateException("GetTemplates", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ISkinObject retVal = ocx.GetTemplates();
-            return retVal;
+            return ocx.GetTemplates();
         }
 
         public virtual ISkinImages GetImages()
@@ -250,8 +249,7 @@ namespace AxACTIVESKINLib
             {
                 throw new AxHost.InvalidActiveXStateException("GetImages", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ISkinImages retVal = ocx.GetImages();
-            return retVal;
+            return ocx.GetImages();
         }
 
         public virtual ISkinSounds GetSounds()
@@ -260,8 +258,7 @@ namespace AxACTIVESKINLib
             {
                 throw new AxHost.InvalidActiveXStateException("GetSounds", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ISkinSounds retVal = ocx.GetSounds();
-            return retVal;
+            return ocx.GetSounds();
         }
 
         /// <summary>
@@ -331,8 +328,7 @@ namespace AxACTIVESKINLib
             {
                 throw new AxHost.InvalidActiveXStateException("GetSkinnedWindow", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ISkinObject retVal = ocx.GetSkinnedWindow(hWnd);
-            return retVal;
+            return ocx.GetSkinnedWindow(hWnd);
         }
 
         public virtual string GetAuthor()
@@ -341,8 +337,7 @@ namespace AxACTIVESKINLib
             {
                 throw new AxHost.InvalidActiveXStateException("GetAuthor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = ocx.GetAuthor();
-            return retVal;
+            return ocx.GetAuthor();
         }
 
         public virtual void SetAuthor(string newVal)
@@ -360,8 +355,7 @@ namespace AxACTIVESKINLib
             {
                 throw new AxHost.InvalidActiveXStateException("GetDescription", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = ocx.GetDescription();
-            return retVal;
+            return ocx.GetDescription();
         }
 
         public virtual void SetDescription(string newVal)
@@ -379,8 +373,7 @@ namespace AxACTIVESKINLib
             {
                 throw new AxHost.InvalidActiveXStateException("GetApplication", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = ocx.GetApplication();
-            return retVal;
+            return ocx.GetApplication();
         }
 
         public virtual void SetApplication(string newVal)
